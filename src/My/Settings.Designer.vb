@@ -39,6 +39,30 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("default")>  _
+        Public Property lang() As String
+            Get
+                Return CType(Me("lang"),String)
+            End Get
+            Set
+                Me("lang") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("212, 2, 22")>  _
+        Public Property theme() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("theme"),Global.System.Drawing.Color)
+            End Get
+            Set
+                Me("theme") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
