@@ -73,7 +73,6 @@ Public Class TimerToolTests
     Public Sub EachTickTakesOneSecondBorrowingMinutesAndHours()
         UI.Run(
             Sub()
-                My.Settings.lang = "none"
                 SetCountdown(0, 3, 12)
                 UI.Raise(timertool.counter, "OnTick")
                 Assert.Equal("00 : 03 : 11", timertool.timelab.Text)
