@@ -162,7 +162,7 @@ Public Class TimerToolTests
         Do While IO.File.ReadAllLines(log).Length < 3 AndAlso Now < deadline
             System.Threading.Thread.Sleep(100)
         Loop
-        Assert.Equal(New String() {"-s", "-l", "-r"}, IO.File.ReadAllLines(log).OrderBy(Function(l) "-s-l-r".IndexOf(l)).ToArray())
+        Assert.Equal(New String() {"-l", "-r", "-s"}, IO.File.ReadAllLines(log).OrderBy(Function(line) line).ToArray())
         IO.File.Delete(log)
     End Sub
 
