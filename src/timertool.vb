@@ -18,6 +18,9 @@ Public Class timertool
         ' minbox are only the user's choice.
         hrcount.Value = hrbox.Value
         mincount.Value = minbox.Value
+        L10 = 0 ' each countdown warns anew
+        L5 = 0
+        L1 = 0
         ' Moving the countdown panel onto Layer1's spot covers the inputs while a countdown runs.
         layer2.Location = Layer1.Location
         counter.Start()
@@ -68,7 +71,7 @@ Public Class timertool
         If hrcount.Value = 0 And seccount.Value = 0 Then ' To add the Annoying Notifications =))
             If mincount.Value = 10 Then
                 If L10 = 0 Then
-                    ' The flag is set before the message box so each warning shows only once.
+                    ' The flag is set before the message box so each warning shows only once a countdown.
                     L10 = 1
                     ' Warnings are shown only when the lang setting is "default".
                     If My.Settings.lang = "default" Then

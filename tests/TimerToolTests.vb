@@ -96,15 +96,20 @@ Public Class TimerToolTests
                 timertool.timelist.Text = "Restart"
                 Dim warnings = UI.MessagesOf(
                     Sub()
-                        For Each minutes In New Integer() {10, 10, 5, 5, 1, 1}
-                            SetCountdown(0, minutes, 1)
-                            UI.Raise(timertool.counter, "OnTick")
+                        For Each countdown In {1, 2} ' a second countdown warns anew
+                            UI.Raise(timertool.startlab, "OnClick")
+                            timertool.counter.Stop() ' the ticks are raised here
+                            For Each minutes In New Integer() {10, 10, 5, 5, 1, 1}
+                                SetCountdown(0, minutes, 1)
+                                UI.Raise(timertool.counter, "OnTick")
+                            Next
                         Next
                     End Sub)
-                Assert.Equal(New String() {
+                Dim once As String() = {
                     "There is 10 minutes left before Restart",
                     "There is 5 minutes left before Restart",
-                    "You have only 1 minute to prepare to Restart"}, warnings)
+                    "You have only 1 minute to prepare to Restart"}
+                Assert.Equal(once.Concat(once), warnings)
             End Sub)
     End Sub
 
